@@ -30,9 +30,9 @@ Public Class CustomCommentsTests
         Dim menu As XElement = XElement.Parse(addIn.RootMenuGetContent(root))
         Assert.Equal("{http://schemas.microsoft.com/office/2006/01/customui}menu", menu.Name.ToString())
         Assert.Equal({"Tesis <débil> & ""vaga""", "Dos"}, menu.Elements().Select(Function(b) b.@label))
-        Dim first As New RibbonControl(menu.Elements().First().@id)
-        Assert.Equal("Defina la tesis.", CallBack(addIn, menu.Elements().First().@getSupertip, first))
-        CallBack(addIn, menu.Elements().First().@onAction, first)
+        Dim first As XElement = menu.Elements().First()
+        Assert.Equal("Defina la tesis.", Callback(addIn, first.@getSupertip, first.@id))
+        Callback(addIn, first.@onAction, first.@id)
         Assert.Equal("La tesis es esta.", application.Document.Text)
         Assert.Equal("tesis", application.Selection.Comments.Single().Scope.Text)
         Assert.Equal("Defina la tesis.", application.Selection.Comments.Single().Range.Text)
@@ -49,8 +49,4 @@ Public Class CustomCommentsTests
         Assert.Equal(0, ribbon.InvalidateCount)
         Assert.False(Connect(New Word.Application("")).RootMenuGetVisible(New RibbonControl("RootMenu")))
     End Sub
-
-    Private Shared Function CallBack(ByVal addIn As ConnectEsp39, ByVal name As String, ByVal control As IRibbonControl) As Object
-        Return GetType(ConnectEsp39).GetMethod(name).Invoke(addIn, {control})
-    End Function
 End Class

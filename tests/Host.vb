@@ -72,6 +72,11 @@ Public MustInherit Class AddInTest
         CType(editor.Controls.Find("CommentList", True)(0), ListBox).SelectedIndex = index
     End Sub
 
+    ''' <summary>Calls the add-in's callback name for the control id, as Word does.</summary>
+    Protected Shared Function Callback(ByVal addIn As ConnectEsp39, ByVal name As String, ByVal id As String) As Object
+        Return GetType(ConnectEsp39).GetMethod(name).Invoke(addIn, {New RibbonControl(id)})
+    End Function
+
     Protected Shared Function Markup(ByVal addIn As ConnectEsp39) As XElement
         Return XElement.Parse(addIn.GetCustomUI("Microsoft.Word.Document"))
     End Function

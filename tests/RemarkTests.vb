@@ -31,7 +31,7 @@ Public Class RemarkTests
     Public Sub ClosingRemarksAreTypedIntoThePaper()
         For Each remark In ClosingRemarks
             Dim application As Word.Application = Document("Fin del trabajo.", 16, 16)
-            GetType(ConnectEsp39).GetMethod(remark).Invoke(Connect(application), {New RibbonControl(remark)})
+            Callback(Connect(application), remark, remark)
             Assert.StartsWith("Fin del trabajo.", application.Document.Text)
             Assert.True(application.Document.Text.Length > 40, remark)
             Assert.Empty(application.Selection.Comments)

@@ -19,10 +19,10 @@ Public Class RibbonTests
         Dim content As XElement = XElement.Parse(addIn.RootMenuGetContent(New RibbonControl("RootMenu")))
         Dim callbacks = Markup(addIn).DescendantsAndSelf().Concat(content.DescendantsAndSelf()).Attributes().
             Where(Function(a) Signatures.ContainsKey(a.Name.LocalName)).ToList()
-        For Each callback In callbacks
-            Dim method As MethodInfo = GetType(ConnectEsp39).GetMethod(callback.Value)
-            Assert.Equal(Signatures(callback.Name.LocalName)(0), ParameterType(method.GetParameters().Single()))
-            Assert.Equal(Signatures(callback.Name.LocalName)(1), method.ReturnType)
+        For Each attribute In callbacks
+            Dim method As MethodInfo = GetType(ConnectEsp39).GetMethod(attribute.Value)
+            Assert.Equal(Signatures(attribute.Name.LocalName)(0), ParameterType(method.GetParameters().Single()))
+            Assert.Equal(Signatures(attribute.Name.LocalName)(1), method.ReturnType)
         Next
         Dim named = callbacks.Select(Function(a) a.Value).ToList()
         For Each method In GetType(ConnectEsp39).GetMethods()
