@@ -30,8 +30,8 @@ Module Program
         If args.Length = 3 Then
             For Each control As XElement In markup.Descendants().Where(Function(e) e.@id IsNot Nothing)
                 Dim label As String = If(control.@label, Callback(control.@getLabel, New RibbonControl(control.@id)))
-                Console.WriteLine("{0}{1} ""{2}""{3}", New String(" "c, 2 * control.Ancestors().Count() - 6), control.@id, label,
-                                  If(IsEnabled(control), "", " (disabled)"))
+                Console.WriteLine("{0}{1} ""{2}""{3}{4}", New String(" "c, 2 * control.Ancestors().Count() - 6), control.@id, label,
+                                  If(Holds(control, "getEnabled"), "", " (disabled)"), If(Holds(control, "getVisible"), "", " (hidden)"))
             Next
             Return 0
         End If
@@ -40,7 +40,7 @@ Module Program
             Dim control As XElement = markup.Descendants().FirstOrDefault(Function(e) e.@id = id)
             If control Is Nothing Then
                 Console.WriteLine("No control {0} on the ribbon.", id)
-            ElseIf Not IsEnabled(control) Then
+            ElseIf Not Holds(control, "getEnabled") Then
                 Console.WriteLine("{0} is disabled.", id)
             Else
                 Callback(control.@onAction, New RibbonControl(id))
@@ -54,12 +54,12 @@ Module Program
     End Function
 
     ''' <summary>
-    ''' A control is enabled when its own getEnabled callback and those of the menus holding it
-    ''' say so.
+    ''' A control is enabled, or shown, when its own getEnabled, or getVisible, callback (the
+    ''' attribute given) and those of the menus holding it say so.
     ''' </summary>
-    Private Function IsEnabled(ByVal control As XElement) As Boolean
-        Return control.AncestorsAndSelf().All(Function(e) e.@getEnabled Is Nothing OrElse
-                                                  CBool(Callback(e.@getEnabled, New RibbonControl(e.@id))))
+    Private Function Holds(ByVal control As XElement, ByVal attribute As String) As Boolean
+        Return control.AncestorsAndSelf().All(Function(e) e.Attribute(attribute) Is Nothing OrElse
+                                                  CBool(Callback(e.Attribute(attribute).Value, New RibbonControl(e.@id))))
     End Function
 
     Private Function Callback(ByVal name As String, ByVal ParamArray args As Object()) As Object
