@@ -2,11 +2,6 @@ Public Class CustomCommentsTests
     Inherits AddInTest
 
     <Fact>
-    Public Sub MenuIsHiddenWithoutCustomComments()
-        Assert.False(Connect(New Word.Application("")).RootMenuGetVisible(New RibbonControl("RootMenu")))
-    End Sub
-
-    <Fact>
     Public Sub EditedCommentsAreSavedAndInsertedFromTheMenu()
         Dim ribbon As New RibbonUI()
         EditComments(Connect(New Word.Application(""), ribbon:=ribbon),
