@@ -8,7 +8,7 @@ Friend Class CommentsEditor
     Public ReadOnly Edited As List(Of CustomComment)
     Private ReadOnly commentList As New ListBox With {.Name = "CommentList", .Bounds = New Drawing.Rectangle(10, 10, 200, 240)}
     Private ReadOnly titleBox As New TextBox With {.Name = "TitleBox", .Bounds = New Drawing.Rectangle(220, 30, 300, 20)}
-    Private ReadOnly bodyBox As New TextBox With {.Name = "BodyBox", .Multiline = True, .Bounds = New Drawing.Rectangle(220, 75, 300, 135)}
+    Private ReadOnly bodyBox As New TextBox With {.Name = "BodyBox", .Multiline = True, .AcceptsReturn = True, .Bounds = New Drawing.Rectangle(220, 75, 300, 135)}
 
     Public Sub New(ByVal comments As List(Of CustomComment))
         Edited = comments.Select(Function(c) New CustomComment(c.Title, c.Text)).ToList()

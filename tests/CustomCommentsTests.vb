@@ -4,10 +4,16 @@ Public Class CustomCommentsTests
     <Fact>
     Public Sub EditedCommentsAreSavedAndInsertedFromTheMenu()
         Dim ribbon As New RibbonUI()
+        Dim afterEnter As DialogResult
         EditComments(Connect(New Word.Application(""), ribbon:=ribbon),
                      Sub(editor)
                          Enter(editor, "Uno", "Texto uno", "AddButton")
                          Enter(editor, "Dos", "Texto dos", "AddButton")
+                         ' Enter, as the message loop hands it to the text box (WM_KEYDOWN), starts a new line there and
+                         ' leaves the editor open.
+                         Dim body As Control = editor.Controls.Find("BodyBox", True)(0)
+                         body.PreProcessMessage(Message.Create(body.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero))
+                         afterEnter = editor.DialogResult
                          Enter(editor, "Tres", "Texto tres", "AddButton")
                          SelectComment(editor, 2)
                          Click(editor, "RemoveButton")
@@ -16,6 +22,7 @@ Public Class CustomCommentsTests
                          Click(editor, "OkButton")
                      End Sub)
         Assert.Equal(1, ribbon.InvalidateCount)
+        Assert.Equal(DialogResult.None, afterEnter)
 
         ' A new add-in, as when Word starts again, finds them in the file.
         Dim application As Word.Application = Document("La tesis es esta.", 3, 8)
