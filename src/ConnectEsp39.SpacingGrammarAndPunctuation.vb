@@ -1,7 +1,7 @@
 Imports System
 Imports Extensibility
 Imports Office = Microsoft.Office.Core
-Imports Spellcheck = Microsoft.Office.Interop.Word
+Imports Word = Microsoft.Office.Interop.Word
 Imports Microsoft.Office.Core
 Imports CustomComments
 
